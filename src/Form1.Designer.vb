@@ -93,7 +93,6 @@ Partial Class Form1
         '
         'ToolTip1
         '
-        Me.ToolTip1.BackColor = System.Drawing.Color.Transparent
         Me.ToolTip1.IsBalloon = True
         Me.ToolTip1.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
         Me.ToolTip1.ToolTipTitle = "STEM CELL File Loader"
