@@ -67,8 +67,12 @@ Public Class Form1
             LblEXEName.Text = UCase(exeName)
             ' The unqualified Icon is the form's own Icon property, so choosing a program also
             ' replaces the form's title bar icon with that program's icon.
+            Dim OldIcon = Icon, OldImage = PicEXEIcon.Image
             Icon = System.Drawing.Icon.ExtractAssociatedIcon(CboApplicationPathsList.Text)
             PicEXEIcon.Image = Icon.ToBitmap
+            ' Release the icon and image that were just replaced
+            OldIcon.Dispose()
+            OldImage?.Dispose()
             ToolTip1.SetToolTip(CboApplicationPathsList, LblEXEName.Text)
 
         Catch
