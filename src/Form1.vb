@@ -15,13 +15,13 @@ Public Class Form1
 
             ' This is the folder of the running program, so the list file is always looked up
             ' beside the executable, whatever the current directory is.
-            Dim CUR_DIR As String = My.Application.Info.DirectoryPath
+            Dim ProgramFolder As String = My.Application.Info.DirectoryPath
 
             ' First remove anything thhat maybe present
             CboApplicationPathsList.Items.Clear()
 
             'Add all the lines of text file to the ComboBox
-            CboApplicationPathsList.Items.AddRange(System.IO.File.ReadAllLines(CUR_DIR & "\ApplicationPaths.txt"))
+            CboApplicationPathsList.Items.AddRange(System.IO.File.ReadAllLines(ProgramFolder & "\ApplicationPaths.txt"))
 
         Catch
 
