@@ -26,8 +26,7 @@ Public Class Form1
         Catch
 
             ' Handle the exception / file not found in this case
-            Dim MyMessage1Caption = "The Teacher's Toolkit - I/O Error Prevented Path-File Execution"
-            Dim My_Message As String = CStr(MsgBox("I/O failed - there has been a file access issue. Are you running from USB? has this been disconnected? or have any of the filenames or sub folders been moved, renamed or deleted?", MsgBoxStyle.Exclamation, MyMessage1Caption))
+            MsgBox("I/O failed - there has been a file access issue. Are you running from USB? has this been disconnected? or have any of the filenames or sub folders been moved, renamed or deleted?", MsgBoxStyle.Exclamation, "The Teacher's Toolkit - I/O Error Prevented Path-File Execution")
 
         End Try
 
